@@ -91,4 +91,21 @@ Public Class FrmSettingsTests
         Assert.Equal("1500", My.Settings.FacebookNotifierInterval)
         Assert.Equal("2000000", My.Settings.WeatherNotifierInterval)
     End Sub
+
+    <Fact>
+    Public Sub StartWithWindowsWritesAndRemovesTheRunValue()
+        My.Settings.StartWithWindows = False
+        Using main As New frmMain
+            Dim settings = OpenSettings(main)
+            settings.chkStartWithWindows.Checked = True
+            settings.btnOK.PerformClick()
+            Dim run = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+            Assert.Equal(Application.StartupPath & "\" & IO.Path.GetFileName(Application.ExecutablePath), run.GetValue("FacebookIntoDesktop"))
+
+            settings = OpenSettings(main)
+            settings.chkStartWithWindows.Checked = False
+            settings.btnOK.PerformClick()
+            Assert.Null(run.GetValue("FacebookIntoDesktop"))
+        End Using
+    End Sub
 End Class
