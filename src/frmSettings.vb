@@ -71,13 +71,13 @@ Public Class frmSettings
             My.Settings.FacebookNotifierInterval = FacebookNotifierInterval.Value
             ' The running timer takes the new interval at once, in milliseconds; 200000 is 200
             ' seconds. The maximum of 10000000 fits in an Integer.
-            callingForm.tmrNotifier.Interval = FacebookNotifierInterval.Value
+            If callingForm IsNot Nothing Then callingForm.tmrNotifier.Interval = FacebookNotifierInterval.Value
         End If
 
         If My.Settings.WeatherNotifierInterval = WeatherNotifierInterval.Value Then
         Else
             My.Settings.WeatherNotifierInterval = WeatherNotifierInterval.Value
-            callingForm.tmrWeather.Interval = WeatherNotifierInterval.Value
+            If callingForm IsNot Nothing Then callingForm.tmrWeather.Interval = WeatherNotifierInterval.Value
         End If
         ' boolTmp starts False, so any state other than Checked saves False.
         Dim boolTmp As Boolean
@@ -114,7 +114,7 @@ Public Class frmSettings
     Private Sub frmSettings_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' If the main window was not maximized, callingFormSize keeps its default,
         ' FormWindowState.Normal.
-        callingForm.WindowState = callingFormSize
+        If callingForm IsNot Nothing Then callingForm.WindowState = callingFormSize
     End Sub
 
     Private Sub frmSettings_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

@@ -60,6 +60,18 @@ Public Class FrmSettingsTests
     End Sub
 
     <Fact>
+    Public Sub WithoutAMainWindowApplySavesTheIntervalsAndTheDialogCloses()
+        My.Settings.FacebookNotifierInterval = "1000"
+        Dim settings As New frmSettings
+        settings.Show()
+        settings.FacebookNotifierInterval.Value = 2500
+        settings.btnApply.PerformClick()
+        Assert.Equal("2500", My.Settings.FacebookNotifierInterval)
+        settings.Close()
+        Assert.True(settings.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub MaximizedMainWindowIsNormalWhileTheDialogIsOpen()
         Using main As New frmMain
             ' Not shown: Mono on 64-bit reads a shown window's state back from X as Normal.
