@@ -21,9 +21,9 @@ Public Class frmSettings
         If My.Settings.StartWithWindows = chkStartWithWindows.CheckState Then
         Else
             My.Settings.StartWithWindows = chkStartWithWindows.CheckState
-            ' Writes to the machine-wide Run key, so Windows starts the program at logon for every
-            ' user; opening it writable needs write access to LocalMachine.
-            Dim registryKey As RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+            ' Writes to the current user's Run key, so Windows starts the program at this user's
+            ' logon; unlike LocalMachine, any user may write it.
+            Dim registryKey As RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
 
             If chkStartWithWindows.CheckState = CheckState.Checked Then
                 ' add to windows startup
@@ -38,6 +38,7 @@ Public Class frmSettings
                 Catch ex As Exception
 
                 End Try
+                registryKey.Close()
 
             End If
         End If

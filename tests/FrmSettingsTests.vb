@@ -105,13 +105,14 @@ Public Class FrmSettingsTests
     End Sub
 
     <Fact>
-    Public Sub StartWithWindowsWritesAndRemovesTheRunValue()
+    Public Sub StartWithWindowsWritesAndRemovesTheUsersRunValue()
         My.Settings.StartWithWindows = False
         Using main As New frmMain
             Dim settings = OpenSettings(main)
             settings.chkStartWithWindows.Checked = True
             settings.btnOK.PerformClick()
-            Dim run = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+            Assert.True(My.Settings.StartWithWindows)
+            Dim run = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
             Assert.Equal(Application.StartupPath & "\" & IO.Path.GetFileName(Application.ExecutablePath), run.GetValue("FacebookIntoDesktop"))
 
             settings = OpenSettings(main)
